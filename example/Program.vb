@@ -13,7 +13,7 @@ Module Program
             For Each arg As String In args
                 Dim parts As String() = arg.Split(New Char() {"="c}, 2)
                 If parts.Length < 2 OrElse Not controls.ContainsKey(parts(0)) Then
-                    Console.Error.WriteLine("The report holds no control named '{0}' (arguments are name=value).", parts(0))
+                    Console.Error.WriteLine("'{0}' is not name=value with the name of a control that the report holds.", arg)
                     Return 1
                 End If
                 controls(parts(0)).Text = parts(1)

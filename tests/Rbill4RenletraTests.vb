@@ -61,6 +61,25 @@ Public Class Rbill4RenletraTests
     End Sub
 
     <Fact>
+    Public Sub ExampleFillsAndPrintsTheNamedControlsAndRefusesAnArgumentWithoutValue()
+        Dim example As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FennorenBillTransaction.Example.exe")
+        Dim output As New IO.StringWriter(), errors As New IO.StringWriter()
+        Dim oldOutput As IO.TextWriter = Console.Out, oldErrors As IO.TextWriter = Console.Error
+        Console.SetOut(output)
+        Console.SetError(errors)
+        Try
+            Assert.Equal(0, AppDomain.CurrentDomain.ExecuteAssembly(example, New String() {"lblBillNo=1042", "cellQty=2"}))
+            Assert.Contains("lblBillNo: 1042" & Environment.NewLine, output.ToString())
+            Assert.Contains("cellQty: 2" & Environment.NewLine, output.ToString())
+            Assert.Equal(1, AppDomain.CurrentDomain.ExecuteAssembly(example, New String() {"lblBillNo"}))
+            Assert.StartsWith("'lblBillNo' is not name=value", errors.ToString())
+        Finally
+            Console.SetOut(oldOutput)
+            Console.SetError(oldErrors)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DisposeRunsTheBaseReportDispose()
         Dim report As New Rbill4Renletra()
         Dim disposed As Boolean = False
